@@ -34,6 +34,7 @@ Public Class 備考Form
     End Sub
 
     Private Sub 備考Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        行の追加を設定(Me.備考DataGridView, Me.備考BindingNavigator)
         Me.備考TableAdapter.Fill(Me.誰でも帳簿ミニDataSet.備考)
         Me.備考DataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.YellowGreen 'ヘッダーの色
         Me.備考DataGridView.RowHeadersDefaultCellStyle.BackColor = Color.YellowGreen '見出しの色

@@ -10,6 +10,11 @@ Public Class 集計Form
     Dim rnum As Integer      'データグリッドの現在の行番号
 
     Private Sub 集計Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' These grids only show results and feed the totals, so they have no new-row line. (Mono's
+        ' DataGridView adds an empty row to the data whenever rows arrive while that line is current.)
+        For Each grid As DataGridView In New DataGridView() {仕入データDataGridView, 経費データDataGridView, 売上データDataGridView, 仕入先リストDataGridView, 経費DataGridView}
+            grid.AllowUserToAddRows = False
+        Next
         Me.仕入データTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.仕入データ)
         Me.仕入先リストTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.仕入先リスト)
         Me.売上データTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.売上データ)
@@ -106,30 +111,29 @@ Public Class 集計Form
         Dim 指定期間データ As Integer = 0
 
         '仕入データBindingSourceのフィルタ
-        For j = 0 To 仕入先リストDataGridView.RowCount - 2
+        For j = 0 To 仕入先リストDataGridView.RowCount - 1
             Dim 仕入先() As String = New String(j) {}
             仕入データBindingSource.RemoveFilter()
             仕入先(j) = 仕入先リストDataGridView.Rows(j).Cells(0).Value
             仕入データBindingSource.Filter = "仕入先 Like '" & Replace(仕入先(j), "'", "''") & "%' And 仕入日データ >= '" & 集計期間_FROM & "' And 仕入日データ <= '" & 集計期間_TO & "'"
             指定期間データ = 0
-            ' The hidden grid shows only the rows that pass the filter, and its last row is the
-            ' empty new-row line, hence RowCount - 2. Cells(3) is 仕入金額 only while the grid's
-            ' column order stays as designed.
-            For i = 0 To 仕入データDataGridView.RowCount - 2
+            ' The hidden grid shows only the rows that pass the filter. Cells(3) is 仕入金額 only
+            ' while the grid's column order stays as designed.
+            For i = 0 To 仕入データDataGridView.RowCount - 1
                 指定期間データ = 指定期間データ + 仕入データDataGridView.Rows(i).Cells(3).Value
             Next
             仕入先リストDataGridView.Rows(j).Cells(1).Value = 指定期間データ
         Next
 
         '経費データBindingSourceのフィルタ
-        For j = 0 To 経費DataGridView.RowCount - 2
+        For j = 0 To 経費DataGridView.RowCount - 1
             Dim 経費() As String = New String(j) {}
             経費データBindingSource.RemoveFilter()
             経費(j) = 経費DataGridView.Rows(j).Cells(0).Value
             経費データBindingSource.Filter = "経費種類 Like '" & Replace(経費(j), "'", "''") & "%' And 経費日データ >= '" & 集計期間_FROM & "' And 経費日データ <= '" & 集計期間_TO & "'"
             指定期間データ = 0
             ' As in the purchase loop; Cells(3) is 経費金額 in this grid's column order.
-            For i = 0 To 経費データDataGridView.RowCount - 2
+            For i = 0 To 経費データDataGridView.RowCount - 1
                 指定期間データ = 指定期間データ + 経費データDataGridView.Rows(i).Cells(3).Value
             Next
             経費DataGridView.Rows(j).Cells(1).Value = 指定期間データ
@@ -139,7 +143,7 @@ Public Class 集計Form
         売上データBindingSource.Filter = "売上日データ >= '" & 集計期間_FROM & "' And 売上日データ <= '" & 集計期間_TO & "'"
         指定期間データ = 0
         ' Cells(2) is 売上金額 in this grid's column order.
-        For i = 0 To 売上データDataGridView.RowCount - 2
+        For i = 0 To 売上データDataGridView.RowCount - 1
             指定期間データ = 指定期間データ + 売上データDataGridView.Rows(i).Cells(2).Value
         Next
         Dim 売上総額 As Integer
@@ -148,14 +152,14 @@ Public Class 集計Form
 
         '仕入データを集計
         Dim 仕入集計 As Integer = 0
-        For i = 0 To 仕入先リストDataGridView.Rows.Count - 2
+        For i = 0 To 仕入先リストDataGridView.Rows.Count - 1
             仕入集計 = 仕入集計 + 仕入先リストDataGridView.Rows(i).Cells(1).Value
         Next
         仕入集計TextBox.Text = 仕入集計.ToString("c")
 
         '経費データを集計
         Dim 経費集計 As Integer = 0
-        For i = 0 To 経費DataGridView.Rows.Count - 2
+        For i = 0 To 経費DataGridView.Rows.Count - 1
             経費集計 = 経費集計 + 経費DataGridView.Rows(i).Cells(1).Value
         Next
         経費集計TextBox.Text = 経費集計.ToString("c")
@@ -332,8 +336,8 @@ Public Class 集計Form
             Dim 仕入金額文字列 As String
             Dim S As New Decimal
 
-            'rnumがRowCount-1になるまで行数分処理する
-            Do Until rnum = .RowCount - 1
+            'rnumがRowCountになるまで行数分処理する
+            Do Until rnum = .RowCount
                 '目的印刷行が印刷可能な行数(maxLines)を超えたら，
                 'PrintPageイベントを発生させる
                 If posX >= maxLines Then
@@ -454,8 +458,8 @@ Public Class 集計Form
             Dim S As New Decimal
             Dim 備考 As String
 
-            'rnumがRowCount-1になるまで行数分処理する
-            Do Until rnum = .RowCount - 1
+            'rnumがRowCountになるまで行数分処理する
+            Do Until rnum = .RowCount
                 '目的印刷行が印刷可能な行数(maxLines)を超えたら，
                 'PrintPageイベントを発生させる
                 If posX >= maxLines Then
@@ -568,8 +572,8 @@ Public Class 集計Form
             Dim 売上金額文字列 As String
             Dim S As New Decimal
 
-            'rnumがRowCount-1になるまで行数分処理する
-            Do Until rnum = .RowCount - 1
+            'rnumがRowCountになるまで行数分処理する
+            Do Until rnum = .RowCount
                 '目的印刷行が印刷可能な行数(maxLines)を超えたら，
                 'PrintPageイベントを発生させる
                 If posX >= maxLines Then

@@ -12,6 +12,7 @@ Public Class 仕入先Form
 
     'フォームOpen
     Private Sub 仕入先_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        行の追加を設定(Me.仕入先リストDataGridView, Me.仕入先リストBindingNavigator)
         Me.仕入先リストTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.仕入先リスト)
         Me.仕入先リストDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.YellowGreen
         Me.仕入先リストDataGridView.RowHeadersDefaultCellStyle.BackColor() = Color.YellowGreen

@@ -35,6 +35,7 @@ Public Class 経費種類Form
     End Sub
 
     Private Sub 経費種類Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        行の追加を設定(Me.経費DataGridView, Me.経費BindingNavigator)
         '経費データを表示する。
         Me.経費TableAdapter.Fill(Me.誰でも帳簿ミニDataSet.経費)
 

@@ -13,6 +13,7 @@ Public Class 仕入データForm
 
     'フォームOpen
     Private Sub 仕入データForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        行の追加を設定(Me.仕入データDataGridView, Me.仕入データBindingNavigator)
         Me.仕入先リストTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.仕入先リスト)
         Me.仕入データTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.仕入データ)
         Me.仕入データDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.YellowGreen
@@ -25,7 +26,7 @@ Public Class 仕入データForm
     End Sub
 
     '仕入日と仕入日データの記録
-    Private Sub 仕入データDataGridView_CellParsing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellParsingEventArgs) Handles 仕入データDataGridView.CellParsing
+    Private Sub 仕入データDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles 仕入データDataGridView.CellEndEdit
         日付記録(Me.仕入データDataGridView, "仕入日", e)
     End Sub
 

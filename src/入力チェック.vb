@@ -13,12 +13,13 @@ Module 入力チェック
     End Sub
 
     '日付を yyyy/MM/dd の文字列で日列に、yyyyMMdd の数値で日データ列に記録する
-    Public Sub 日付記録(ByVal grid As DataGridView, ByVal 日列 As String, ByVal e As DataGridViewCellParsingEventArgs)
-        If grid.Columns(e.ColumnIndex).DataPropertyName = 日列 AndAlso IsDate(e.Value) Then
-            Dim 日付 As Date = CDate(e.Value)
-            e.Value = 日付.ToString("yyyy/MM/dd")
-            e.ParsingApplied = True
-            CType(grid.Rows(e.RowIndex).DataBoundItem, DataRowView)(日列 & "データ") = CInt(日付.ToString("yyyyMMdd"))
+    Public Sub 日付記録(ByVal grid As DataGridView, ByVal 日列 As String, ByVal e As DataGridViewCellEventArgs)
+        Dim 値 As Object = grid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+        If grid.Columns(e.ColumnIndex).DataPropertyName = 日列 AndAlso IsDate(値) Then
+            Dim 日付 As Date = CDate(値)
+            Dim row As DataRow = CType(grid.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
+            row(日列) = 日付.ToString("yyyy/MM/dd")
+            row(日列 & "データ") = CInt(日付.ToString("yyyyMMdd"))
         End If
     End Sub
 

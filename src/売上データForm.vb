@@ -13,6 +13,7 @@ Public Class 売上データForm
 
     'フォームOpen
     Private Sub 売上データForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        行の追加を設定(Me.売上データDataGridView, Me.売上データBindingNavigator)
         Me.売上データTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.売上データ)
         Me.売上データDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.YellowGreen
         Me.売上データDataGridView.RowHeadersDefaultCellStyle.BackColor = Color.YellowGreen
@@ -24,7 +25,7 @@ Public Class 売上データForm
     End Sub
 
     '売上日と売上日データの記録
-    Private Sub 売上データDataGridView_CellParsing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellParsingEventArgs) Handles 売上データDataGridView.CellParsing
+    Private Sub 売上データDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles 売上データDataGridView.CellEndEdit
         日付記録(Me.売上データDataGridView, "売上日", e)
     End Sub
 

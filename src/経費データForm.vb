@@ -13,6 +13,7 @@ Public Class 経費データForm
 
     'フォームOpen
     Private Sub 経費データForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        行の追加を設定(Me.経費データDataGridView, Me.経費データBindingNavigator)
         Me.経費TableAdapter.Fill(Me.誰でも帳簿ミニDataSet.経費)
         Me.備考TableAdapter.Fill(Me.誰でも帳簿ミニDataSet.備考)
         Me.経費データTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.経費データ)
@@ -26,7 +27,7 @@ Public Class 経費データForm
     End Sub
 
     '経費日と経費日データの記録
-    Private Sub 経費データDataGridView_CellParsing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellParsingEventArgs) Handles 経費データDataGridView.CellParsing
+    Private Sub 経費データDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles 経費データDataGridView.CellEndEdit
         日付記録(Me.経費データDataGridView, "経費日", e)
     End Sub
 

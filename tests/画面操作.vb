@@ -74,6 +74,43 @@ Module 画面操作
         Return main
     End Function
 
+    ''' <summary>Clicks a button of the main window as a user does, on its tab picked first.</summary>
+    Public Sub 押す(ByVal main As Form1, ByVal button As String)
+        Dim target As Button = main.Controls.Find(button, True)(0)
+        Dim page As TabPage = target.Parent
+        main.TabControl1.SelectedTab = page
+        Application.DoEvents()
+        target.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Presses the navigator's 新規追加 and returns the new row's index.</summary>
+    Public Function 追加(ByVal navigator As BindingNavigator) As Integer
+        navigator.Items("BindingNavigatorAddNewItem").PerformClick()
+        Return navigator.BindingSource.Position
+    End Function
+
+    ''' <summary>Types a value into a grid cell as a user does: picks the cell, edits it, ends the
+    ''' edit. Returns False when the grid refuses the value and keeps the cell in edit.</summary>
+    Public Function 入力(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As String, ByVal value As String) As Boolean
+        Dim col As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column)
+        grid.CurrentCell = grid.Rows(row).Cells(col.Index)
+        grid.BeginEdit(True)
+        Dim combo As ComboBox = TryCast(grid.EditingControl, ComboBox)
+        If combo IsNot Nothing Then
+            combo.SelectedIndex = combo.FindStringExact(value)
+        Else
+            grid.EditingControl.Text = value
+        End If
+        Return grid.EndEdit()
+    End Function
+
+    ''' <summary>The values a grid column shows, new-row line left out.</summary>
+    Public Function 列(ByVal grid As DataGridView, ByVal column As String) As String()
+        Dim col As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column)
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(col.Index).Value)).ToArray()
+    End Function
+
     ''' <summary>The window of the given type that the program opened.</summary>
     Public Function 開いた画面(Of T As Form)() As T
         Application.DoEvents()
