@@ -63,8 +63,18 @@ Module 画面操作
                 buttons.First(Function(b) b IsNot Nothing AndAlso b.Text = answer).PerformClick()
                 Return
             End If
+            ' The print dialog (CommonDialog+DialogForm) is answered with its OK button.
+            If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                表示.Add(f.Text)
+                子孫(f).OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                Return
+            End If
         Next
     End Sub
+
+    Private Function 子孫(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(子孫(c)))
+    End Function
 
     ''' <summary>Starts the main window as the program does; the trial check in its Load runs first.</summary>
     Public Function メイン画面() As Form1
