@@ -299,8 +299,8 @@ Public Class バックアップForm
             Select Case dialog1
                 Case Windows.Forms.DialogResult.Yes
                     '仕入
-                    誰でも帳簿ミニDataSet.仕入データ.ReadXmlSchema("" & TextBox3.Text & "" & "\仕入データ.xsd")
-                    誰でも帳簿ミニDataSet.仕入データ.ReadXml("" & TextBox3.Text & "" & "\仕入データ.xml")
+                    誰でも帳簿ミニDataSet.仕入データ.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\仕入データ.xsd"))
+                    誰でも帳簿ミニDataSet.仕入データ.ReadXml(読む("" & TextBox3.Text & "" & "\仕入データ.xml"))
                     ' Update relies on ReadXml leaving the loaded rows as Added. GetChanges
                     ' returns a copy, so AcceptChanges on the dataset table is what stops the same
                     ' rows being inserted again. It returns Nothing when the file holds no rows.
@@ -312,8 +312,8 @@ Public Class バックアップForm
                         changes.Dispose()
                     End If
                     '売上
-                    誰でも帳簿ミニDataSet.売上データ.ReadXmlSchema("" & TextBox3.Text & "" & "\売上データ.xsd")
-                    誰でも帳簿ミニDataSet.売上データ.ReadXml("" & TextBox3.Text & "" & "\売上データ.xml")
+                    誰でも帳簿ミニDataSet.売上データ.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\売上データ.xsd"))
+                    誰でも帳簿ミニDataSet.売上データ.ReadXml(読む("" & TextBox3.Text & "" & "\売上データ.xml"))
                     Dim changes2 As DataTable
                     changes2 = 誰でも帳簿ミニDataSet.売上データ.GetChanges(DataRowState.Added)
                     If Not changes2 Is Nothing Then
@@ -322,8 +322,8 @@ Public Class バックアップForm
                         changes2.Dispose()
                     End If
                     '経費データ
-                    誰でも帳簿ミニDataSet.経費データ.ReadXmlSchema("" & TextBox3.Text & "" & "\経費データ.xsd")
-                    誰でも帳簿ミニDataSet.経費データ.ReadXml("" & TextBox3.Text & "" & "\経費データ.xml")
+                    誰でも帳簿ミニDataSet.経費データ.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\経費データ.xsd"))
+                    誰でも帳簿ミニDataSet.経費データ.ReadXml(読む("" & TextBox3.Text & "" & "\経費データ.xml"))
                     Dim changes3 As DataTable
                     changes3 = 誰でも帳簿ミニDataSet.経費データ.GetChanges(DataRowState.Added)
                     If Not changes3 Is Nothing Then
@@ -332,8 +332,8 @@ Public Class バックアップForm
                         changes3.Dispose()
                     End If
                     '仕入先
-                    誰でも帳簿ミニDataSet.仕入先リスト.ReadXmlSchema("" & TextBox3.Text & "" & "\仕入先リスト.xsd")
-                    誰でも帳簿ミニDataSet.仕入先リスト.ReadXml("" & TextBox3.Text & "" & "\仕入先リスト.xml")
+                    誰でも帳簿ミニDataSet.仕入先リスト.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\仕入先リスト.xsd"))
+                    誰でも帳簿ミニDataSet.仕入先リスト.ReadXml(読む("" & TextBox3.Text & "" & "\仕入先リスト.xml"))
                     Dim changes4 As DataTable
                     changes4 = 誰でも帳簿ミニDataSet.仕入先リスト.GetChanges(DataRowState.Added)
                     If Not changes4 Is Nothing Then
@@ -342,8 +342,8 @@ Public Class バックアップForm
                         changes4.Dispose()
                     End If
                     '経費
-                    誰でも帳簿ミニDataSet.経費.ReadXmlSchema("" & TextBox3.Text & "" & "\経費.xsd")
-                    誰でも帳簿ミニDataSet.経費.ReadXml("" & TextBox3.Text & "" & "\経費.xml")
+                    誰でも帳簿ミニDataSet.経費.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\経費.xsd"))
+                    誰でも帳簿ミニDataSet.経費.ReadXml(読む("" & TextBox3.Text & "" & "\経費.xml"))
                     Dim changes5 As DataTable
                     changes5 = 誰でも帳簿ミニDataSet.経費.GetChanges(DataRowState.Added)
                     If Not changes5 Is Nothing Then
@@ -353,8 +353,8 @@ Public Class バックアップForm
                     End If
 
                     '備考
-                    誰でも帳簿ミニDataSet.備考.ReadXmlSchema("" & TextBox3.Text & "" & "\備考.xsd")
-                    誰でも帳簿ミニDataSet.備考.ReadXml("" & TextBox3.Text & "" & "\備考.xml")
+                    誰でも帳簿ミニDataSet.備考.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\備考.xsd"))
+                    誰でも帳簿ミニDataSet.備考.ReadXml(読む("" & TextBox3.Text & "" & "\備考.xml"))
                     Dim changes6 As DataTable
                     changes6 = 誰でも帳簿ミニDataSet.備考.GetChanges(DataRowState.Added)
                     If Not changes6 Is Nothing Then
@@ -374,6 +374,12 @@ Public Class バックアップForm
             End Select
         End If
     End Sub
+
+    ' ReadXml and ReadXmlSchema given a file name take it for a URI, and Mono then reads "\" as "/";
+    ' the file is read here by its name as it was written.
+    Private Function 読む(ByVal path As String) As StringReader
+        Return New StringReader(File.ReadAllText(path))
+    End Function
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Dim strfileName As String

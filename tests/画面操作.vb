@@ -13,6 +13,9 @@ Module 画面操作
     Public 表示 As New List(Of String)
     Private ReadOnly 答え As New Queue(Of String)
 
+    ''' <summary>Called with each open window while a modal loop runs, for windows the test answers itself.</summary>
+    Public 開いたら As Action(Of Form)
+
     Public Sub 実行(ByVal body As Action)
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "誰でも帳簿ミニ-" & IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
@@ -20,6 +23,7 @@ Module 画面操作
         IO.File.WriteAllText("C:\誰でも帳簿ミニ\bk.txt", "")
         表示.Clear()
         答え.Clear()
+        開いたら = Nothing
         Dim failure As Exception = Nothing
         Dim ui As New Thread(
             Sub()
@@ -63,6 +67,7 @@ Module 画面操作
                 buttons.First(Function(b) b IsNot Nothing AndAlso b.Text = answer).PerformClick()
                 Return
             End If
+            If 開いたら IsNot Nothing Then 開いたら(f)
             ' The print dialog (CommonDialog+DialogForm) is answered with its OK button.
             If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
                 表示.Add(f.Text)
