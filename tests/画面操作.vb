@@ -86,6 +86,8 @@ Module 画面操作
         Dim main As New Form1()
         main.Show()
         Application.DoEvents()
+        ' A first start on this machine registers the trial; its messages are not the test's.
+        表示.Clear()
         Return main
     End Function
 

@@ -10,8 +10,12 @@ Public Class 起動Tests
         Try
             body()
         Finally
-            If sub1 <> "" Then SaveSetting(AppName, "Mein", "Sub1", sub1)
-            If sub2 <> "" Then SaveSetting(AppName, "Mein", "Sub2", sub2)
+            If sub1 = "" Then
+                If GetSetting(AppName, "Mein", "Sub1", "") <> "" Then DeleteSetting(AppName)
+            Else
+                SaveSetting(AppName, "Mein", "Sub1", sub1)
+                SaveSetting(AppName, "Mein", "Sub2", sub2)
+            End If
         End Try
     End Sub
 
@@ -22,7 +26,8 @@ Public Class 起動Tests
                 If GetSetting(AppName, "Mein", "Sub1", "") <> "" Then DeleteSetting(AppName)
                 実行(
                     Sub()
-                        Dim main As Form1 = メイン画面()
+                        Dim main As New Form1()
+                        main.Show()
                         Dim today As String = DateTime.Now.ToString("yyyy/MM/dd")
                         Dim later As String = DateTime.Now.AddMonths(1).ToString("yyyy/MM/dd")
                         Assert.Equal({"試用期間の登録をします", "試用期間は登録日から一ヶ月間です"}, 表示)
@@ -44,7 +49,8 @@ Public Class 起動Tests
                 実行(
                     Sub()
                         答える("OK", "No")
-                        Dim main As Form1 = メイン画面()
+                        Dim main As New Form1()
+                        main.Show()
                         Assert.Equal({"試用期間が過ぎました。継続して使用する場合はライセンスを購入してください。", "バックアップしますか?"}, 表示)
                         Assert.True(main.IsDisposed)
                     End Sub)
