@@ -2587,7 +2587,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
-
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM 経費 WHERE (ID = ?)"
@@ -2636,7 +2635,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         End Function
     End Class
     
-
     '''<summary>
     '''経費データ の読み込みと保存に使う接続とコマンドです。
     '''</summary>
@@ -2704,7 +2702,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
-
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM 経費データ WHERE (経費データNo = ?)"
@@ -2761,7 +2758,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         End Function
     End Class
     
-
     '''<summary>
     '''仕入データ の読み込みと保存に使う接続とコマンドです。
     '''</summary>
@@ -2829,7 +2825,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
-
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM 仕入データ WHERE (仕入データNo = ?)"
@@ -2884,7 +2879,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         End Function
     End Class
     
-
     '''<summary>
     '''仕入先リスト の読み込みと保存に使う接続とコマンドです。
     '''</summary>
@@ -2952,7 +2946,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
-
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM 仕入先リスト WHERE (ID = ?)"
@@ -3001,7 +2994,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         End Function
     End Class
     
-
     '''<summary>
     '''売上データ の読み込みと保存に使う接続とコマンドです。
     '''</summary>
@@ -3069,7 +3061,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
-
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM 売上データ WHERE (売上データNo = ?)"
@@ -3122,7 +3113,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         End Function
     End Class
     
-
     '''<summary>
     '''備考 の読み込みと保存に使う接続とコマンドです。
     '''</summary>
@@ -3190,7 +3180,6 @@ Namespace 誰でも帳簿ミニDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitAdapter()
             Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
-
             Me._adapter.DeleteCommand = New Global.System.Data.OleDb.OleDbCommand
             Me._adapter.DeleteCommand.Connection = Me.Connection
             Me._adapter.DeleteCommand.CommandText = "DELETE FROM 備考 WHERE (ID = ?)"

@@ -10,7 +10,6 @@ Namespace Global.System.Data.OleDb
     End Enum
 
     Public Class OleDbConnection
-        Implements IDisposable
 
         Private _inner As Mono.Data.Sqlite.SqliteConnection
 
@@ -49,24 +48,16 @@ Namespace Global.System.Data.OleDb
             If _inner IsNot Nothing Then _inner.Dispose()
             _inner = Nothing
         End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
-        End Sub
     End Class
 
+    ' The TableAdapters bind parameters by SourceColumn, in order; the name and size are not used.
     Public Class OleDbParameter
-        Public Property ParameterName As String
         Public Property OleDbType As OleDbType
-        Public Property Size As Integer
         Public Property SourceColumn As String
         Public Property SourceVersion As DataRowVersion = DataRowVersion.Current
-        Public Property Value As Object
 
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal sourceColumn As String)
-            Me.ParameterName = name
             Me.OleDbType = dataType
-            Me.Size = size
             Me.SourceColumn = sourceColumn
         End Sub
     End Class
@@ -76,7 +67,6 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbCommand
-        Implements IDisposable
 
         Public Property Connection As OleDbConnection
         Public Property CommandText As String
@@ -90,7 +80,6 @@ Namespace Global.System.Data.OleDb
                 q.DbType = If(p.OleDbType = OleDbType.Integer, DbType.Int32, DbType.String)
                 q.SourceColumn = p.SourceColumn
                 q.SourceVersion = p.SourceVersion
-                q.Value = If(p.Value, DBNull.Value)
                 command.Parameters.Add(q)
             Next
             Return command
@@ -101,9 +90,6 @@ Namespace Global.System.Data.OleDb
                 Return command.ExecuteNonQuery()
             End Using
         End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-        End Sub
     End Class
 
     Public Class OleDbDataAdapter

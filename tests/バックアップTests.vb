@@ -3,10 +3,6 @@ Public Class バックアップTests
 
     Private Shared ReadOnly 表 As String() = {"経費", "経費データ", "仕入データ", "仕入先リスト", "売上データ", "備考"}
 
-    Private Shared Function アダプター(ByVal table As String) As Object
-        Return Activator.CreateInstance(GetType(誰でも帳簿ミニDataSetTableAdapters.備考TableAdapter).Assembly.GetType("誰でも帳簿ミニ.誰でも帳簿ミニDataSetTableAdapters." & table & "TableAdapter"))
-    End Function
-
     ' What the database holds, a line a row.
     Private Shared Function 全データ() As String
         Dim data As New 誰でも帳簿ミニDataSet()

@@ -13,7 +13,7 @@ Public Class 入力Tests
     End Sub
 
     ' Opens the screen from the main window, enters each row through the grid and saves.
-    Private Function 入力して保存(ByVal button As String, ByVal table As String, ByVal rows()() As String) As Form
+    Private Sub 入力して保存(ByVal button As String, ByVal table As String, ByVal rows()() As String)
         Dim main As Form1 = メイン画面()
         押す(main, button)
         Dim screen As Form = Application.OpenForms(table & "Form")
@@ -26,8 +26,7 @@ Public Class 入力Tests
             Next
         Next
         navigator.Items(table & "BindingNavigatorSaveItem").PerformClick()
-        Return screen
-    End Function
+    End Sub
 
     <Theory>
     <InlineData("仕入データButton", "仕入データ", "仕入日", "仕入先", "山田商店", "仕入金額")>
@@ -47,8 +46,7 @@ Public Class 入力Tests
                 Assert.Equal("保存しました", 表示.Last())
 
                 Dim saved As New 誰でも帳簿ミニDataSet()
-                Dim adapter As Object = Activator.CreateInstance(GetType(誰でも帳簿ミニDataSetTableAdapters.備考TableAdapter).Assembly.GetType("誰でも帳簿ミニ.誰でも帳簿ミニDataSetTableAdapters." & table & "TableAdapter"))
-                adapter.Fill(saved.Tables(table))
+                アダプター(table).Fill(saved.Tables(table))
                 Dim rows = saved.Tables(table).Rows.Cast(Of DataRow)().ToArray()
                 Assert.Equal({"2026/03/05", "2026/04/30"}, rows.Select(Function(r) CStr(r(day))))
                 Assert.Equal({20260305, 20260430}, rows.Select(Function(r) CInt(r(day & "データ"))))

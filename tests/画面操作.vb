@@ -128,6 +128,11 @@ Module 画面操作
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(col.Index).Value)).ToArray()
     End Function
 
+    ''' <summary>The program's TableAdapter of the named table.</summary>
+    Public Function アダプター(ByVal table As String) As Object
+        Return Activator.CreateInstance(GetType(Form1).Assembly.GetType("誰でも帳簿ミニ.誰でも帳簿ミニDataSetTableAdapters." & table & "TableAdapter"))
+    End Function
+
     ''' <summary>The window of the given type that the program opened.</summary>
     Public Function 開いた画面(Of T As Form)() As T
         Application.DoEvents()
