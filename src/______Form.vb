@@ -376,9 +376,10 @@ Public Class バックアップForm
     End Sub
 
     ' ReadXml and ReadXmlSchema given a file name take it for a URI, and Mono then reads "\" as "/";
-    ' the file is read here by its name as it was written.
+    ' the file is read here by its name as it was written. A folder picked with 参照 under Mono ends
+    ' in "\", so its file names are joined with "\\"; the files themselves were written with one.
     Private Function 読む(ByVal path As String) As StringReader
-        Return New StringReader(File.ReadAllText(path))
+        Return New StringReader(File.ReadAllText(If(File.Exists(path), path, path.Replace("\\", "\"))))
     End Function
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged

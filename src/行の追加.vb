@@ -3,6 +3,9 @@
 ''' its own whenever it becomes current, and BindingSource.AddNew leaves the position on the first row
 ''' while its DataView reports the new row twice. So these grids show no new-row line, and the
 ''' navigator's add button puts a finished empty row into the table and moves to it.
+''' Mono's Validate does nothing, so the grid ends its edit itself before a navigator button or the
+''' form's closing handler reads the table; and after a removal Mono's BindingSource moves to the
+''' last row while the grid marks the next one, so 削除 sets the position back to the grid's row.
 ''' </summary>
 Module 行の追加
 
@@ -15,6 +18,12 @@ Module 行の追加
                 Dim table As DataTable = CType(source.List, DataView).Table
                 table.Rows.Add(table.NewRow())
                 source.MoveLast()
+            End Sub
+        AddHandler navigator.ItemClicked, Sub() grid.EndEdit()
+        AddHandler grid.FindForm().Closing, Sub() grid.EndEdit()
+        AddHandler navigator.DeleteItem.Click,
+            Sub()
+                If grid.CurrentRow IsNot Nothing Then navigator.BindingSource.Position = grid.CurrentRow.Index
             End Sub
     End Sub
 

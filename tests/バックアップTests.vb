@@ -65,7 +65,8 @@ Public Class バックアップTests
                 screen = 開いた画面(Of バックアップForm)()
                 Assert.Equal(folder, screen.TextBox1.Text)
                 screen.バックアップデータ復元RadioButton.Checked = True
-                screen.TextBox3.Text = saved
+                ' As 参照 picks the folder under Mono, with a "\" at its end.
+                screen.TextBox3.Text = saved & "\"
                 答える("Yes", "Yes", "OK")
                 screen.Button1.PerformClick()
                 Assert.Equal({"仕入、売上、経費などすべてのデータが削除されます。削除しても良いですか?", "復元を開始しますか?", "復元を完了しました"}, 表示)

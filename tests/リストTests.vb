@@ -58,4 +58,27 @@ Public Class リストTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub 削除は表で選んだ行を消す()
+        実行(
+            Sub()
+                Dim data As New 誰でも帳簿ミニDataSet()
+                For Each name As String In {"一", "二", "三", "四", "五", "六"}
+                    data.備考.Add備考Row(name)
+                Next
+                Call New 誰でも帳簿ミニDataSetTableAdapters.備考TableAdapter().Update(data.備考)
+                押す(メイン画面(), "備考リストButton")
+                Dim screen As 備考Form = 開いた画面(Of 備考Form)()
+                Dim grid As DataGridView = screen.備考DataGridView
+                grid.CurrentCell = grid.Rows(3).Cells(1)
+                クリック(screen.BindingNavigatorDeleteItem)
+                Assert.Equal("五", 列(grid, "備考")(grid.CurrentRow.Index))
+                クリック(screen.BindingNavigatorDeleteItem)
+                クリック(screen.備考BindingNavigatorSaveItem)
+                Dim saved As New 誰でも帳簿ミニDataSet()
+                Call New 誰でも帳簿ミニDataSetTableAdapters.備考TableAdapter().Fill(saved.備考)
+                Assert.Equal({"一", "二", "三", "六"}, saved.備考.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("備考"))))
+            End Sub)
+    End Sub
+
 End Class

@@ -82,4 +82,30 @@ Public Class 入力Tests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub 編集中の値を保存し閉じる前に確認する()
+        実行(
+            Sub()
+                リストを用意()
+                押す(メイン画面(), "経費データButton")
+                Dim screen As 経費データForm = 開いた画面(Of 経費データForm)()
+                Dim grid As DataGridView = screen.経費データDataGridView
+                Dim row As Integer = 追加(screen.経費データBindingNavigator)
+                入力(grid, row, "経費日", "2026/3/5")
+                入力(grid, row, "経費金額", "1200")
+                入力途中(grid, row, "経費種類", "交通費")
+                クリック(screen.経費データBindingNavigatorSaveItem)
+                Assert.Equal("保存しました", 表示.Last())
+
+                入力途中(grid, row, "経費金額", "1300")
+                答える("No")
+                screen.Close()
+                Assert.Equal("未保存のデータがあります。保存せずに終了しますか?", 表示.Last())
+                Assert.False(screen.IsDisposed)
+                Dim saved As New 誰でも帳簿ミニDataSet()
+                Call New 誰でも帳簿ミニDataSetTableAdapters.経費データTableAdapter().Fill(saved.経費データ)
+                Assert.Equal({"交通費"}, saved.経費データ.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("経費種類"))))
+            End Sub)
+    End Sub
+
 End Class

@@ -110,6 +110,12 @@ Module 画面操作
     ''' <summary>Types a value into a grid cell as a user does: picks the cell, edits it, ends the
     ''' edit. Returns False when the grid refuses the value and keeps the cell in edit.</summary>
     Public Function 入力(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As String, ByVal value As String) As Boolean
+        入力途中(grid, row, column, value)
+        Return grid.EndEdit()
+    End Function
+
+    ''' <summary>Types or picks a value in a grid cell and leaves the cell in edit, as before Return.</summary>
+    Public Sub 入力途中(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As String, ByVal value As String)
         Dim col As DataGridViewColumn = grid.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.DataPropertyName = column)
         grid.CurrentCell = grid.Rows(row).Cells(col.Index)
         grid.BeginEdit(True)
@@ -119,8 +125,19 @@ Module 画面操作
         Else
             grid.EditingControl.Text = value
         End If
-        Return grid.EndEdit()
-    End Function
+    End Sub
+
+    ''' <summary>Clicks a navigator button with the mouse: its tool strip sees the pointer move onto
+    ''' the button, press and release there.</summary>
+    Public Sub クリック(ByVal item As ToolStripItem)
+        Dim x As Integer = item.Bounds.X + item.Width \ 2
+        Dim y As Integer = item.Bounds.Y + item.Height \ 2
+        For Each name As String In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+            Dim button As MouseButtons = If(name = "OnMouseMove", MouseButtons.None, MouseButtons.Left)
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item.Owner, {New MouseEventArgs(button, 1, x, y, 0)})
+        Next
+        Application.DoEvents()
+    End Sub
 
     ''' <summary>The values a grid column shows, new-row line left out.</summary>
     Public Function 列(ByVal grid As DataGridView, ByVal column As String) As String()
