@@ -207,7 +207,7 @@ MessageBoxDefaultButton.Button2)
 
                         ' Only 仕入データ, 売上データ and 経費データ are emptied. 仕入先リスト, 経費 and 備考 are kept for
                         ' the next year.
-                        Dim Connection As New System.Data.OleDb.OleDbConnection
+                        Using Connection As New System.Data.OleDb.OleDbConnection
                         Connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\誰でも帳簿ミニ\誰でも帳簿ミニ.mdb"
                         'SQL文をセット
                         Dim DeleteCmd As New System.Data.OleDb.OleDbCommand()
@@ -233,6 +233,7 @@ MessageBoxDefaultButton.Button2)
                         Connection.Open()
                         DeleteCmd.ExecuteNonQuery()
                         Connection.Close()
+                        End Using
                         ' The DELETEs go straight to the .mdb file, so the DataSet on this form
                         ' still holds the old rows until it is filled again.
                         MessageBox.Show("年次更新を完了しました")

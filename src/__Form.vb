@@ -115,7 +115,7 @@ Public Class 集計Form
             Dim 仕入先() As String = New String(j) {}
             仕入データBindingSource.RemoveFilter()
             仕入先(j) = 仕入先リストDataGridView.Rows(j).Cells(0).Value
-            仕入データBindingSource.Filter = "仕入先 Like '" & Replace(仕入先(j), "'", "''") & "%' And 仕入日データ >= '" & 集計期間_FROM & "' And 仕入日データ <= '" & 集計期間_TO & "'"
+            仕入データBindingSource.Filter = "仕入先 = '" & Replace(仕入先(j), "'", "''") & "' And 仕入日データ >= '" & 集計期間_FROM & "' And 仕入日データ <= '" & 集計期間_TO & "'"
             指定期間データ = 0
             ' The hidden grid shows only the rows that pass the filter. Cells(3) is 仕入金額 only
             ' while the grid's column order stays as designed.
@@ -130,7 +130,7 @@ Public Class 集計Form
             Dim 経費() As String = New String(j) {}
             経費データBindingSource.RemoveFilter()
             経費(j) = 経費DataGridView.Rows(j).Cells(0).Value
-            経費データBindingSource.Filter = "経費種類 Like '" & Replace(経費(j), "'", "''") & "%' And 経費日データ >= '" & 集計期間_FROM & "' And 経費日データ <= '" & 集計期間_TO & "'"
+            経費データBindingSource.Filter = "経費種類 = '" & Replace(経費(j), "'", "''") & "' And 経費日データ >= '" & 集計期間_FROM & "' And 経費日データ <= '" & 集計期間_TO & "'"
             指定期間データ = 0
             ' As in the purchase loop; Cells(3) is 経費金額 in this grid's column order.
             For i = 0 To 経費データDataGridView.RowCount - 1
@@ -186,6 +186,7 @@ Public Class 集計Form
             Dim HatchBrush3 As New Drawing2D.HatchBrush(Drawing2D.HatchStyle.ZigZag, Color.White, Color.Lime)
             Dim myPen As New Pen(Color.Black)
             Dim mySolidBrush As New SolidBrush(Color.Red)
+            Dim myFont As New Font("MS ゴシック", 8)
 
             'PictureBox1の図形描画
             '外枠描画
@@ -194,19 +195,23 @@ Public Class 集計Form
             grfx.FillRectangle(HatchBrush2, 11, 11, 仕入率, 30)
             grfx.FillRectangle(HatchBrush2, 21, 46, 10, 20)
             If 仕入集計 <> 0 Then
-                grfx.DrawString(仕入文字列, New Font("MS ゴシック", 8), Brushes.Black, 31, 51)
+                grfx.DrawString(仕入文字列, myFont, Brushes.Black, 31, 51)
             End If
             '経費描画
             grfx.FillRectangle(HatchBrush3, 11 + 仕入率, 11, 経費率, 30)
             grfx.FillRectangle(HatchBrush3, 91, 46, 10, 20)
             If 経費集計 <> 0 Then
-                grfx.DrawString(経費文字列, New Font("MS ゴシック", 8), Brushes.Black, 101, 51)
+                grfx.DrawString(経費文字列, myFont, Brushes.Black, 101, 51)
             End If
             '利益描画
             grfx.FillRectangle(mySolidBrush, 11 + 仕入率 + 経費率, 11, 399 - 仕入率 - 経費率, 30)
-            grfx.DrawString(利益文字列, New Font("MS ゴシック", 8), Brushes.Black, 430, 18)
+            grfx.DrawString(利益文字列, myFont, Brushes.Black, 430, 18)
             grfx.Dispose()
             HatchBrush2.Dispose()
+            HatchBrush3.Dispose()
+            myPen.Dispose()
+            mySolidBrush.Dispose()
+            myFont.Dispose()
         Else
             ' With no sales the text totals are still shown; only the percentages and chart are
             ' skipped.
@@ -244,8 +249,11 @@ Public Class 集計Form
         myDialog1.Document = myPDocument1
         myDialog2.Document = myPDocument2
         myDialog3.Document = myPDocument3
-        ' Only the first dialog is shown; its result decides whether all three lists print.
+        ' Only the first dialog is shown; its result decides whether all three lists print, and the
+        ' printer chosen in it prints all three.
         If myDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            myPDocument2.PrinterSettings = myPDocument1.PrinterSettings
+            myPDocument3.PrinterSettings = myPDocument1.PrinterSettings
             'ページ番号を初期化
             CurrentPage = 0
             '印刷開始
@@ -379,8 +387,14 @@ Public Class 集計Form
 
         'ページ番号
         CurrentPage = CurrentPage + 1
+        f1.Dispose()
         f1 = New Font("MS ゴシック", 10)
         e.Graphics.DrawString("PAGE " & CurrentPage, f1, Brushes.Black, 180, 15)
+        f1.Dispose()
+        f2.Dispose()
+        f3.Dispose()
+        myPen.Dispose()
+        space.Dispose()
 
     End Sub
 
@@ -499,8 +513,14 @@ Public Class 集計Form
 
         'ページ番号
         CurrentPage = CurrentPage + 1
+        f1.Dispose()
         f1 = New Font("MS ゴシック", 10)
         e.Graphics.DrawString("PAGE " & CurrentPage, f1, Brushes.Black, 180, 15)
+        f1.Dispose()
+        f2.Dispose()
+        f3.Dispose()
+        myPen.Dispose()
+        space.Dispose()
 
     End Sub
 
@@ -606,8 +626,14 @@ Public Class 集計Form
 
         'ページ番号
         CurrentPage = CurrentPage + 1
+        f1.Dispose()
         f1 = New Font("MS ゴシック", 10)
         e.Graphics.DrawString("PAGE " & CurrentPage, f1, Brushes.Black, 180, 15)
+        f1.Dispose()
+        f2.Dispose()
+        f3.Dispose()
+        myPen.Dispose()
+        space.Dispose()
 
     End Sub
 

@@ -170,7 +170,7 @@ Public Class バックアップForm
                     'データベース全削除
 
 
-                    Dim connection As New OleDbConnection
+                    Using connection As New OleDbConnection
                     ' The database path is fixed and sits in the same folder as bk.txt.
                     connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\誰でも帳簿ミニ\誰でも帳簿ミニ.mdb"
 
@@ -223,6 +223,7 @@ Public Class バックアップForm
                     connection.Open()
                     command6.ExecuteNonQuery()
                     connection.Close()
+                    End Using
 
                     ' Sends any rows added in memory since the last fill into the now empty table.
                     ' Rows loaded by Fill are Unchanged and are not sent.
@@ -274,9 +275,10 @@ Public Class バックアップForm
                         changes6.Dispose()
                     End If
 
-                ' Answering No skips only the deletes; the refill and the restore prompt below
-                ' still run.
+                ' Answering No cancels the restore, which would add the backup rows on top of
+                ' the rows still in the database.
                 Case Windows.Forms.DialogResult.No
+                    Return
             End Select
 
             '備考データ

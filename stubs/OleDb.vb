@@ -10,6 +10,7 @@ Namespace Global.System.Data.OleDb
     End Enum
 
     Public Class OleDbConnection
+        Implements IDisposable
 
         Private _inner As Mono.Data.Sqlite.SqliteConnection
 
@@ -47,6 +48,10 @@ Namespace Global.System.Data.OleDb
         Public Sub Close()
             If _inner IsNot Nothing Then _inner.Dispose()
             _inner = Nothing
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
         End Sub
     End Class
 

@@ -58,7 +58,8 @@ Public Class バックアップTests
                 Call New 誰でも帳簿ミニDataSetTableAdapters.備考TableAdapter().Fill(data.備考)
                 data.備考(0).Delete()
                 Call New 誰でも帳簿ミニDataSetTableAdapters.備考TableAdapter().Update(data.備考)
-                Assert.NotEqual(backedUp, 全データ())
+                Dim changed As String = 全データ()
+                Assert.NotEqual(backedUp, changed)
 
                 表示.Clear()
                 main.バックアップと復元ToolStripMenuItem.PerformClick()
@@ -67,6 +68,13 @@ Public Class バックアップTests
                 screen.バックアップデータ復元RadioButton.Checked = True
                 ' As 参照 picks the folder under Mono, with a "\" at its end.
                 screen.TextBox3.Text = saved & "\"
+                ' No to the deletion cancels the restore and leaves the data as it is.
+                答える("No")
+                screen.Button1.PerformClick()
+                Assert.Equal({"仕入、売上、経費などすべてのデータが削除されます。削除しても良いですか?"}, 表示)
+                Assert.Equal(changed, 全データ())
+
+                表示.Clear()
                 答える("Yes", "Yes", "OK")
                 screen.Button1.PerformClick()
                 Assert.Equal({"仕入、売上、経費などすべてのデータが削除されます。削除しても良いですか?", "復元を開始しますか?", "復元を完了しました"}, 表示)

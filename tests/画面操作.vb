@@ -77,7 +77,7 @@ Module 画面操作
         Next
     End Sub
 
-    Private Function 子孫(ByVal parent As Control) As IEnumerable(Of Control)
+    Public Function 子孫(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(子孫(c)))
     End Function
 

@@ -65,6 +65,36 @@ Public Class 集計Tests
     End Sub
 
     <Fact>
+    Public Sub 名前の始まりが同じ仕入先と経費種類を分けて合計する()
+        実行(
+            Sub()
+                データを用意()
+                Dim tables As String() = {"仕入先リスト", "経費", "仕入データ", "経費データ"}
+                Dim data As New 誰でも帳簿ミニDataSet()
+                For Each table As String In tables
+                    アダプター(table).Fill(data.Tables(table))
+                Next
+                data.仕入先リスト.Add仕入先リストRow("山田")
+                data.仕入先リスト.Add仕入先リストRow("[本店]")
+                data.経費.Add経費Row("交通")
+                data.仕入データ.Add仕入データRow("2026/03/06", "山田", 100, 20260306)
+                data.仕入データ.Add仕入データRow("2026/03/07", "[本店]", 30, 20260307)
+                data.経費データ.Add経費データRow("2026/03/11", "交通", 50, 20260311, "現金")
+                For Each table As String In tables
+                    アダプター(table).Update(data.Tables(table))
+                Next
+                押す(メイン画面(), "集計Button")
+                Dim screen As 集計Form = 開いた画面(Of 集計Form)()
+                期間を選ぶ(screen, True, New Date(2026, 3, 15))
+                screen.集計Button.PerformClick()
+                Assert.Equal({"山田商店=1000", "鈴木商店=2000", "山田=100", "[本店]=30"}, 合計(screen.仕入先リストDataGridView))
+                Assert.Equal({"交通費=500", "消耗品費=0", "交通=50"}, 合計(screen.経費DataGridView))
+                Assert.Equal(3130.ToString("c"), screen.仕入集計TextBox.Text)
+                Assert.Equal(550.ToString("c"), screen.経費集計TextBox.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub 売上がない月と売上を超える月を知らせる()
         実行(
             Sub()
@@ -105,8 +135,19 @@ Public Class 集計Tests
             Sub()
                 Dim screen As 集計Form = 集計画面()
                 期間を選ぶ(screen, True, New Date(2026, 3, 15))
+                ' A second printer beside the default one, picked in the print dialog.
+                Shell("lpadmin -p PDF2 -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd", AppWinStyle.Hide, True)
+                Dim jobs As Func(Of Integer) = Function()
+                                                   Shell("sh -c ""lpstat -W completed -o PDF2 > jobs.txt""", AppWinStyle.Hide, True)
+                                                   Return IO.File.ReadAllLines("jobs.txt").Length
+                                               End Function
+                Dim before As Integer = jobs()
+                開いたら = Sub(f As Form)
+                             If f.GetType().Name = "DialogForm" Then 子孫(f).OfType(Of ComboBox)().Single().SelectedItem = "PDF2"
+                         End Sub
                 Dim texts As String() = 印刷された(3, Sub() screen.プリンターButton.PerformClick())
                 Assert.Equal(3, texts.Length)
+                Assert.Equal(before + 3, jobs())
                 Dim 仕入 As String = texts.Single(Function(t) t.Contains("仕入データ"))
                 Dim 経費 As String = texts.Single(Function(t) t.Contains("経費データ"))
                 Dim 売上 As String = texts.Single(Function(t) t.Contains("売上データ"))
