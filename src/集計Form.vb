@@ -53,12 +53,12 @@ Public Class 集計Form
             '集計期間のテキストボックスに値セット
             集計年TextBox1.Text = DateTimePicker1.Value.Year
             集計月TextBox1.Text = ("0" & DateTimePicker1.Value.Month).Substring(("0" & DateTimePicker1.Value.Month).Length - 2)
-            集計日TextBox1.Text = 0 & 1
+            集計日TextBox1.Text = "01"
             集計年TextBox2.Text = DateTimePicker1.Value.Year
             集計月TextBox2.Text = ("0" & DateTimePicker1.Value.Month).Substring(("0" & DateTimePicker1.Value.Month).Length - 2)
             'その月に日が何日まであるか調べてセット
-            If DateTimePicker1.Value.Month = (0 & 1) Or DateTimePicker1.Value.Month = (0 & 3) Or DateTimePicker1.Value.Month = (0 & 5) Or DateTimePicker1.Value.Month = (0 & 7) _
-                Or DateTimePicker1.Value.Month = (0 & 8) Or DateTimePicker1.Value.Month = 10 Or DateTimePicker1.Value.Month = 12 Then
+            If DateTimePicker1.Value.Month = 1 Or DateTimePicker1.Value.Month = 3 Or DateTimePicker1.Value.Month = 5 Or DateTimePicker1.Value.Month = 7 _
+                Or DateTimePicker1.Value.Month = 8 Or DateTimePicker1.Value.Month = 10 Or DateTimePicker1.Value.Month = 12 Then
                 集計日TextBox2.Text = 31
             ElseIf DateTimePicker1.Value.Month = 2 Then
                 集計日TextBox2.Text = DateTime.DaysInMonth(DateTimePicker1.Value.Year, 2)
@@ -70,8 +70,8 @@ Public Class 集計Form
             '年集計
             '集計期間のテキストボックスに値セット
             集計年TextBox1.Text = DateTimePicker1.Value.Year
-            集計月TextBox1.Text = 0 & 1
-            集計日TextBox1.Text = 0 & 1
+            集計月TextBox1.Text = "01"
+            集計日TextBox1.Text = "01"
             集計年TextBox2.Text = DateTimePicker1.Value.Year
             集計月TextBox2.Text = 12
             集計日TextBox2.Text = 31
@@ -112,10 +112,9 @@ Public Class 集計Form
 
         '仕入データBindingSourceのフィルタ
         For j = 0 To 仕入先リストDataGridView.RowCount - 1
-            Dim 仕入先() As String = New String(j) {}
             仕入データBindingSource.RemoveFilter()
-            仕入先(j) = 仕入先リストDataGridView.Rows(j).Cells(0).Value
-            仕入データBindingSource.Filter = "仕入先 = '" & Replace(仕入先(j), "'", "''") & "' And 仕入日データ >= '" & 集計期間_FROM & "' And 仕入日データ <= '" & 集計期間_TO & "'"
+            Dim 仕入先 As String = 仕入先リストDataGridView.Rows(j).Cells(0).Value
+            仕入データBindingSource.Filter = "仕入先 = '" & Replace(仕入先, "'", "''") & "' And 仕入日データ >= '" & 集計期間_FROM & "' And 仕入日データ <= '" & 集計期間_TO & "'"
             指定期間データ = 0
             ' The hidden grid shows only the rows that pass the filter. Cells(3) is 仕入金額 only
             ' while the grid's column order stays as designed.
@@ -127,10 +126,9 @@ Public Class 集計Form
 
         '経費データBindingSourceのフィルタ
         For j = 0 To 経費DataGridView.RowCount - 1
-            Dim 経費() As String = New String(j) {}
             経費データBindingSource.RemoveFilter()
-            経費(j) = 経費DataGridView.Rows(j).Cells(0).Value
-            経費データBindingSource.Filter = "経費種類 = '" & Replace(経費(j), "'", "''") & "' And 経費日データ >= '" & 集計期間_FROM & "' And 経費日データ <= '" & 集計期間_TO & "'"
+            Dim 経費 As String = 経費DataGridView.Rows(j).Cells(0).Value
+            経費データBindingSource.Filter = "経費種類 = '" & Replace(経費, "'", "''") & "' And 経費日データ >= '" & 集計期間_FROM & "' And 経費日データ <= '" & 集計期間_TO & "'"
             指定期間データ = 0
             ' As in the purchase loop; Cells(3) is 経費金額 in this grid's column order.
             For i = 0 To 経費データDataGridView.RowCount - 1
@@ -277,7 +275,7 @@ Public Class 集計Form
 
         Dim myBrush As Brush
         Dim myPen As Pen
-        Dim posX As Integer
+        Dim lineCount As Integer
         Dim lineSpace As Integer
         Dim maxLines As Integer
         Dim f1 As Font
@@ -334,7 +332,7 @@ Public Class 集計Form
         'データグリッドの行間スペース（フォントを作成してから計算する）
         lineSpace = f3.Height * 0.5
         maxLines = 20      '1ページに印刷する最大行数
-        posX = 0                     'このページで印刷した行数
+        lineCount = 0                     'このページで印刷した行数
         'コントロール行の値を出力
         With 仕入データDataGridView
             Dim 仕入データNo As Integer
@@ -348,7 +346,7 @@ Public Class 集計Form
             Do Until rnum = .RowCount
                 '目的印刷行が印刷可能な行数(maxLines)を超えたら，
                 'PrintPageイベントを発生させる
-                If posX >= maxLines Then
+                If lineCount >= maxLines Then
                     'さらに印刷するページがまだあるという意味
                     e.HasMorePages = True
                     ' rnum keeps its value, so the next PrintPage call continues from the first
@@ -373,15 +371,15 @@ Public Class 集計Form
 
                 '各コントロールの値を出力
                 '仕入データNoを印刷
-                g.DrawString(仕入データNo, f3, myBrush, 32, posX * lineSpace + fontTopPosition)
+                g.DrawString(仕入データNo, f3, myBrush, 32, lineCount * lineSpace + fontTopPosition)
                 '仕入日を印刷
-                g.DrawString(仕入日, f3, myBrush, 62, posX * lineSpace + fontTopPosition)
+                g.DrawString(仕入日, f3, myBrush, 62, lineCount * lineSpace + fontTopPosition)
                 '仕入先を印刷
-                g.DrawString(仕入先, f3, myBrush, 92, posX * lineSpace + fontTopPosition)
+                g.DrawString(仕入先, f3, myBrush, 92, lineCount * lineSpace + fontTopPosition)
                 '仕入金額を印刷
-                g.DrawString(仕入金額文字列, f3, myBrush, S, posX * lineSpace + fontTopPosition)
+                g.DrawString(仕入金額文字列, f3, myBrush, S, lineCount * lineSpace + fontTopPosition)
                 rnum = rnum + 1   '次の行を処理する
-                posX += 1
+                lineCount += 1
             Loop
         End With
 
@@ -403,7 +401,7 @@ Public Class 集計Form
 
         Dim myBrush As Brush
         Dim myPen As Pen
-        Dim posX As Integer
+        Dim lineCount As Integer
         Dim lineSpace As Integer
         Dim maxLines As Integer
         Dim f1 As Font
@@ -460,7 +458,7 @@ Public Class 集計Form
         'データグリッドの行間スペース（フォントを作成してから計算する）
         lineSpace = f3.Height * 0.5
         maxLines = 20      '1ページに印刷する最大行数
-        posX = 0                     'このページで印刷した行数
+        lineCount = 0                     'このページで印刷した行数
         '経費データBindingSource
         'コントロール行の値を出力
         With 経費データDataGridView
@@ -476,7 +474,7 @@ Public Class 集計Form
             Do Until rnum = .RowCount
                 '目的印刷行が印刷可能な行数(maxLines)を超えたら，
                 'PrintPageイベントを発生させる
-                If posX >= maxLines Then
+                If lineCount >= maxLines Then
                     'さらに印刷するページがまだあるという意味
                     e.HasMorePages = True
                     Exit Do
@@ -501,13 +499,13 @@ Public Class 集計Form
                 S = 153 - Len(経費金額文字列) - Len(Replace(経費金額文字列, ",", "")) * 0.425
 
                 '各コントロールの値を出力
-                g.DrawString(経費データNo, f3, myBrush, 32, posX * lineSpace + fontTopPosition)
-                g.DrawString(経費日, f3, myBrush, 62, posX * lineSpace + fontTopPosition)
-                g.DrawString(経費種類, f3, myBrush, 92, posX * lineSpace + fontTopPosition)
-                g.DrawString(備考, f3, myBrush, 117, posX * lineSpace + fontTopPosition)
-                g.DrawString(経費金額文字列, f3, myBrush, S, posX * lineSpace + fontTopPosition)
+                g.DrawString(経費データNo, f3, myBrush, 32, lineCount * lineSpace + fontTopPosition)
+                g.DrawString(経費日, f3, myBrush, 62, lineCount * lineSpace + fontTopPosition)
+                g.DrawString(経費種類, f3, myBrush, 92, lineCount * lineSpace + fontTopPosition)
+                g.DrawString(備考, f3, myBrush, 117, lineCount * lineSpace + fontTopPosition)
+                g.DrawString(経費金額文字列, f3, myBrush, S, lineCount * lineSpace + fontTopPosition)
                 rnum = rnum + 1   '次の行を処理する
-                posX += 1
+                lineCount += 1
             Loop
         End With
 
@@ -529,7 +527,7 @@ Public Class 集計Form
 
         Dim myBrush As Brush
         Dim myPen As Pen
-        Dim posX As Integer
+        Dim lineCount As Integer
         Dim lineSpace As Integer
         Dim maxLines As Integer
         Dim f1 As Font
@@ -582,7 +580,7 @@ Public Class 集計Form
         'データグリッドの行間スペース（フォントを作成してから計算する）
         lineSpace = f3.Height * 0.5
         maxLines = 20      '1ページに印刷する最大行数
-        posX = 0                     'このページで印刷した行数
+        lineCount = 0                     'このページで印刷した行数
         '売上データBindingSource
         'コントロール行の値を出力
         With 売上データDataGridView
@@ -596,7 +594,7 @@ Public Class 集計Form
             Do Until rnum = .RowCount
                 '目的印刷行が印刷可能な行数(maxLines)を超えたら，
                 'PrintPageイベントを発生させる
-                If posX >= maxLines Then
+                If lineCount >= maxLines Then
                     'さらに印刷するページがまだあるという意味
                     e.HasMorePages = True
                     Exit Do
@@ -616,11 +614,11 @@ Public Class 集計Form
                 S = 153 - Len(売上金額文字列) - Len(Replace(売上金額文字列, ",", "")) * 0.425
 
                 '各コントロールの値を出力
-                g.DrawString(売上データNo, f3, myBrush, 32, posX * lineSpace + fontTopPosition)
-                g.DrawString(売上日, f3, myBrush, 62, posX * lineSpace + fontTopPosition)
-                g.DrawString(売上金額文字列, f3, myBrush, S, posX * lineSpace + fontTopPosition)
+                g.DrawString(売上データNo, f3, myBrush, 32, lineCount * lineSpace + fontTopPosition)
+                g.DrawString(売上日, f3, myBrush, 62, lineCount * lineSpace + fontTopPosition)
+                g.DrawString(売上金額文字列, f3, myBrush, S, lineCount * lineSpace + fontTopPosition)
                 rnum = rnum + 1   '次の行を処理する
-                posX += 1
+                lineCount += 1
             Loop
         End With
 
