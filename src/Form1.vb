@@ -171,10 +171,10 @@ MessageBoxDefaultButton.Button2)
         ' same folder.
         backupfold = "年次更新_" & date1.ToString("yyyyMMdd")
         ' ディレクトリの存在を確認する
-        If Not System.IO.Directory.Exists("C:\誰でも帳簿ミニ\" & backupfold & "") Then
+        If Not System.IO.Directory.Exists("C:\誰でも帳簿ミニ\" & backupfold) Then
 
             ' ディレクトリが存在しなければ作成する
-            MessageBox.Show("" & backupfold & "という名称で保存先のディレクトリーを作成します")
+            MessageBox.Show(backupfold & "という名称で保存先のディレクトリーを作成します")
 
             System.IO.Directory.CreateDirectory("C:\誰でも帳簿ミニ\" & backupfold & "\")
         End If

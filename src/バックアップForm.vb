@@ -17,17 +17,12 @@ Public Class バックアップForm
         Me.仕入データTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.仕入データ)
         '経費データ
         Me.経費データTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.経費データ)
-        Dim strPath As String
         Dim objTextReader As StreamReader
         ' Code page 932 is Shift-JIS, the same encoding FormClosed writes with. The file must
         ' already exist, or the constructor throws and the form does not finish loading.
         objTextReader = New StreamReader("C:\誰でも帳簿ミニ\bk.txt", Encoding.GetEncoding(932))
         '前回バックアップ先指定ディレクトリ
         TextBox1.Text = objTextReader.ReadToEnd()
-        Dim strToday As String
-        strToday = DateTime.Now.ToString("yyyyMMdd")
-        '指定ディレクトリコピー先
-        strPath = TextBox1.Text & "\誰でも帳簿ミニ_" & strToday & ".lzh"
         objTextReader.Close()
 
         'ラジオボタン指定
@@ -101,9 +96,9 @@ Public Class バックアップForm
             strfileName = "\誰でも帳簿ミニBK_" & strToday
 
             'フォルダ作成
-            If Not (System.IO.Directory.Exists(("" & TextBox1.Text & "" & strfileName & ""))) Then
+            If Not System.IO.Directory.Exists(TextBox1.Text & strfileName) Then
                 MessageBox.Show("保存先のディレクトリーを作成します")
-                System.IO.Directory.CreateDirectory(("" & TextBox1.Text & "" & strfileName & "\"))
+                System.IO.Directory.CreateDirectory(TextBox1.Text & strfileName & "\")
             End If
 
             ' Button2 makes No the default, so Enter alone does not start the backup.
@@ -114,28 +109,28 @@ Public Class バックアップForm
                 ' file names from the chosen folder, so a rename here must be matched there.
                 Case Windows.Forms.DialogResult.Yes
                     '仕入
-                    誰でも帳簿ミニDataSet.仕入データ.WriteXmlSchema("" & TextBox1.Text & "" & strfileName & "\仕入データ.xsd")
-                    誰でも帳簿ミニDataSet.仕入データ.WriteXml("" & TextBox1.Text & "" & strfileName & "\仕入データ.xml")
+                    誰でも帳簿ミニDataSet.仕入データ.WriteXmlSchema(TextBox1.Text & strfileName & "\仕入データ.xsd")
+                    誰でも帳簿ミニDataSet.仕入データ.WriteXml(TextBox1.Text & strfileName & "\仕入データ.xml")
 
                     '売上
-                    誰でも帳簿ミニDataSet.売上データ.WriteXmlSchema("" & TextBox1.Text & "" & strfileName & "\売上データ.xsd")
-                    誰でも帳簿ミニDataSet.売上データ.WriteXml("" & TextBox1.Text & "" & strfileName & "\売上データ.xml")
+                    誰でも帳簿ミニDataSet.売上データ.WriteXmlSchema(TextBox1.Text & strfileName & "\売上データ.xsd")
+                    誰でも帳簿ミニDataSet.売上データ.WriteXml(TextBox1.Text & strfileName & "\売上データ.xml")
 
                     '経費データ
-                    誰でも帳簿ミニDataSet.経費データ.WriteXmlSchema("" & TextBox1.Text & "" & strfileName & "\経費データ.xsd")
-                    誰でも帳簿ミニDataSet.経費データ.WriteXml("" & TextBox1.Text & "" & strfileName & "\経費データ.xml")
+                    誰でも帳簿ミニDataSet.経費データ.WriteXmlSchema(TextBox1.Text & strfileName & "\経費データ.xsd")
+                    誰でも帳簿ミニDataSet.経費データ.WriteXml(TextBox1.Text & strfileName & "\経費データ.xml")
 
                     '仕入先リスト
-                    誰でも帳簿ミニDataSet.仕入先リスト.WriteXmlSchema("" & TextBox1.Text & "" & strfileName & "\仕入先リスト.xsd")
-                    誰でも帳簿ミニDataSet.仕入先リスト.WriteXml("" & TextBox1.Text & "" & strfileName & "\仕入先リスト.xml")
+                    誰でも帳簿ミニDataSet.仕入先リスト.WriteXmlSchema(TextBox1.Text & strfileName & "\仕入先リスト.xsd")
+                    誰でも帳簿ミニDataSet.仕入先リスト.WriteXml(TextBox1.Text & strfileName & "\仕入先リスト.xml")
 
                     '経費
-                    誰でも帳簿ミニDataSet.経費.WriteXmlSchema("" & TextBox1.Text & "" & strfileName & "\経費.xsd")
-                    誰でも帳簿ミニDataSet.経費.WriteXml("" & TextBox1.Text & "" & strfileName & "\経費.xml")
+                    誰でも帳簿ミニDataSet.経費.WriteXmlSchema(TextBox1.Text & strfileName & "\経費.xsd")
+                    誰でも帳簿ミニDataSet.経費.WriteXml(TextBox1.Text & strfileName & "\経費.xml")
 
                     '備考
-                    誰でも帳簿ミニDataSet.備考.WriteXmlSchema("" & TextBox1.Text & "" & strfileName & "\備考.xsd")
-                    誰でも帳簿ミニDataSet.備考.WriteXml("" & TextBox1.Text & "" & strfileName & "\備考.xml")
+                    誰でも帳簿ミニDataSet.備考.WriteXmlSchema(TextBox1.Text & strfileName & "\備考.xsd")
+                    誰でも帳簿ミニDataSet.備考.WriteXml(TextBox1.Text & strfileName & "\備考.xml")
 
                     MessageBox.Show("完了しました")
                     Me.Close()
@@ -301,8 +296,8 @@ Public Class バックアップForm
             Select Case dialog1
                 Case Windows.Forms.DialogResult.Yes
                     '仕入
-                    誰でも帳簿ミニDataSet.仕入データ.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\仕入データ.xsd"))
-                    誰でも帳簿ミニDataSet.仕入データ.ReadXml(読む("" & TextBox3.Text & "" & "\仕入データ.xml"))
+                    誰でも帳簿ミニDataSet.仕入データ.ReadXmlSchema(読む(TextBox3.Text & "\仕入データ.xsd"))
+                    誰でも帳簿ミニDataSet.仕入データ.ReadXml(読む(TextBox3.Text & "\仕入データ.xml"))
                     ' Update relies on ReadXml leaving the loaded rows as Added. GetChanges
                     ' returns a copy, so AcceptChanges on the dataset table is what stops the same
                     ' rows being inserted again. It returns Nothing when the file holds no rows.
@@ -314,8 +309,8 @@ Public Class バックアップForm
                         changes.Dispose()
                     End If
                     '売上
-                    誰でも帳簿ミニDataSet.売上データ.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\売上データ.xsd"))
-                    誰でも帳簿ミニDataSet.売上データ.ReadXml(読む("" & TextBox3.Text & "" & "\売上データ.xml"))
+                    誰でも帳簿ミニDataSet.売上データ.ReadXmlSchema(読む(TextBox3.Text & "\売上データ.xsd"))
+                    誰でも帳簿ミニDataSet.売上データ.ReadXml(読む(TextBox3.Text & "\売上データ.xml"))
                     Dim changes2 As DataTable
                     changes2 = 誰でも帳簿ミニDataSet.売上データ.GetChanges(DataRowState.Added)
                     If Not changes2 Is Nothing Then
@@ -324,8 +319,8 @@ Public Class バックアップForm
                         changes2.Dispose()
                     End If
                     '経費データ
-                    誰でも帳簿ミニDataSet.経費データ.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\経費データ.xsd"))
-                    誰でも帳簿ミニDataSet.経費データ.ReadXml(読む("" & TextBox3.Text & "" & "\経費データ.xml"))
+                    誰でも帳簿ミニDataSet.経費データ.ReadXmlSchema(読む(TextBox3.Text & "\経費データ.xsd"))
+                    誰でも帳簿ミニDataSet.経費データ.ReadXml(読む(TextBox3.Text & "\経費データ.xml"))
                     Dim changes3 As DataTable
                     changes3 = 誰でも帳簿ミニDataSet.経費データ.GetChanges(DataRowState.Added)
                     If Not changes3 Is Nothing Then
@@ -334,8 +329,8 @@ Public Class バックアップForm
                         changes3.Dispose()
                     End If
                     '仕入先
-                    誰でも帳簿ミニDataSet.仕入先リスト.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\仕入先リスト.xsd"))
-                    誰でも帳簿ミニDataSet.仕入先リスト.ReadXml(読む("" & TextBox3.Text & "" & "\仕入先リスト.xml"))
+                    誰でも帳簿ミニDataSet.仕入先リスト.ReadXmlSchema(読む(TextBox3.Text & "\仕入先リスト.xsd"))
+                    誰でも帳簿ミニDataSet.仕入先リスト.ReadXml(読む(TextBox3.Text & "\仕入先リスト.xml"))
                     Dim changes4 As DataTable
                     changes4 = 誰でも帳簿ミニDataSet.仕入先リスト.GetChanges(DataRowState.Added)
                     If Not changes4 Is Nothing Then
@@ -344,8 +339,8 @@ Public Class バックアップForm
                         changes4.Dispose()
                     End If
                     '経費
-                    誰でも帳簿ミニDataSet.経費.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\経費.xsd"))
-                    誰でも帳簿ミニDataSet.経費.ReadXml(読む("" & TextBox3.Text & "" & "\経費.xml"))
+                    誰でも帳簿ミニDataSet.経費.ReadXmlSchema(読む(TextBox3.Text & "\経費.xsd"))
+                    誰でも帳簿ミニDataSet.経費.ReadXml(読む(TextBox3.Text & "\経費.xml"))
                     Dim changes5 As DataTable
                     changes5 = 誰でも帳簿ミニDataSet.経費.GetChanges(DataRowState.Added)
                     If Not changes5 Is Nothing Then
@@ -355,8 +350,8 @@ Public Class バックアップForm
                     End If
 
                     '備考
-                    誰でも帳簿ミニDataSet.備考.ReadXmlSchema(読む("" & TextBox3.Text & "" & "\備考.xsd"))
-                    誰でも帳簿ミニDataSet.備考.ReadXml(読む("" & TextBox3.Text & "" & "\備考.xml"))
+                    誰でも帳簿ミニDataSet.備考.ReadXmlSchema(読む(TextBox3.Text & "\備考.xsd"))
+                    誰でも帳簿ミニDataSet.備考.ReadXml(読む(TextBox3.Text & "\備考.xml"))
                     Dim changes6 As DataTable
                     changes6 = 誰でも帳簿ミニDataSet.備考.GetChanges(DataRowState.Added)
                     If Not changes6 Is Nothing Then
@@ -391,7 +386,7 @@ Public Class バックアップForm
         strfileName = "\誰でも帳簿ミニBK_" & strToday
         ' Shows the folder Button1 will create, using the date at the moment of typing. Button1
         ' takes the date again when pressed, so after midnight the two can differ.
-        TextBox2.Text = "" & TextBox1.Text & "" & strfileName & ""
+        TextBox2.Text = TextBox1.Text & strfileName
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -15,7 +15,7 @@ Public Class 仕入先Form
         行の追加を設定(Me.仕入先リストDataGridView, Me.仕入先リストBindingNavigator)
         Me.仕入先リストTableAdapter.Fill(Me.誰でも帳簿ミニDataSet.仕入先リスト)
         Me.仕入先リストDataGridView.ColumnHeadersDefaultCellStyle.BackColor = Color.YellowGreen
-        Me.仕入先リストDataGridView.RowHeadersDefaultCellStyle.BackColor() = Color.YellowGreen
+        Me.仕入先リストDataGridView.RowHeadersDefaultCellStyle.BackColor = Color.YellowGreen
 
     End Sub
 
